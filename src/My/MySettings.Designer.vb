@@ -41,3 +41,16 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+
+    'Hands out MySettings.Default as My.Settings.
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.WindowsApplication19.My.MySettings
+            Get
+                Return Global.WindowsApplication19.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
