@@ -28,6 +28,8 @@ Public Class Form1Tests
                     End Sub
                 closer.Start()
                 Application.Run(form)
+                'Sends the closed windows' last requests to X; they would stay on screen otherwise.
+                Application.DoEvents()
                 closer.Dispose()
             End Sub)
         ui.SetApartmentState(Threading.ApartmentState.STA)
@@ -73,12 +75,18 @@ Public Class Form1Tests
         Return Process.Start(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "start"))
     End Function
 
-    Private Shared Function Xdotool(arguments As String) As String
-        Dim tool = Process.Start(New ProcessStartInfo("timeout", "60 xdotool " & arguments) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim output = tool.StandardOutput.ReadToEnd().Trim()
-        tool.WaitForExit()
-        Return output
+    'Waits for a visible window with the given title and returns its id. xdotool may stop on a
+    'window that closes while it looks, so it is asked again each half second.
+    Private Shared Function WaitForWindow(title As String) As String
+        For attempt = 1 To 120
+            Dim tool = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name ""^" & title & "$""") With {
+                .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim found = tool.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            tool.WaitForExit()
+            If found.Length > 0 Then Return found(0)
+            Threading.Thread.Sleep(500)
+        Next
+        Throw New TimeoutException(title & " did not show")
     End Function
 
     <Fact>
@@ -86,14 +94,13 @@ Public Class Form1Tests
         Dim first = StartCopy()
         Dim second As Process = Nothing
         Try
-            Assert.NotEqual("", Xdotool("search --sync --onlyvisible --name ""^CLEO SCRIPT GENERATOR$"""))
+            WaitForWindow("CLEO SCRIPT GENERATOR")
             second = StartCopy()
-            Dim box = Xdotool("search --sync --onlyvisible --name ""^ERROR$""")
-            Assert.NotEqual("", box)
+            Dim box = WaitForWindow("ERROR")
             Assert.False(second.HasExited)
             'The box may not take keys yet when it first shows, so Enter is pressed until it is answered.
             For attempt = 1 To 30
-                Xdotool("keydown --window " & box & " Return")
+                Process.Start("xdotool", "keydown --window " & box & " Return").WaitForExit()
                 If second.WaitForExit(1000) Then Exit For
             Next
             Assert.True(second.HasExited, "the second copy did not end")
