@@ -3,13 +3,13 @@
 ''' copies it to the clipboard and confirms with a message box.
 ''' </summary>
 Public Class Form1
-    Private VPROCAGC As Process()
+    Private RunningCopies As Process()
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Matches on process name without the .exe extension, and the result includes this
         ' instance. A count above one therefore means another copy with the same executable name
         ' is already running. Renaming the executable changes what is counted.
-        VPROCAGC = Process.GetProcessesByName("WindowsApplication19")
-        If VPROCAGC.Count > 1 Then
+        RunningCopies = Process.GetProcessesByName("WindowsApplication19")
+        If RunningCopies.Count > 1 Then
             ' Stops any sound started through My.Computer.Audio in this process before the error
             ' box appears.
             My.Computer.Audio.Stop()
